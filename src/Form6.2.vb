@@ -7,7 +7,7 @@ Partial Public Class Form6
     ''' Asks whether to save, then closes the form either way. The vbYesNo style allows only Yes or
     ''' No, so the Else branch is the No answer.
     ''' </summary>
-    Private Sub AvslutaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub AvslutaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AvslutaToolStripMenuItem.Click
 
         Dim result As Object
         Dim msg As Object
@@ -226,43 +226,43 @@ Partial Public Class Form6
     ''' <summary>
     ''' Each help button shows a fixed message for one input field and changes no state.
     ''' </summary>
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         MsgBox("Här skriver du in längden från kolvens topp till cylinderns överkant när kolven är i TDC (Top Dead Center), alltså när kolven är så högt upp som möjligt")
     End Sub
 
-    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         MsgBox("Här skriver du in höjden av din kolv. Du ska mäta på kanten av kolven och inte i mitten av den.")
     End Sub
 
-    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         MsgBox("Här skriver du in motorns slaglängd. Det är hur mycket kolven rör sig upp och ner i cylinderloppet.")
     End Sub
 
-    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         MsgBox("Här skriver du in längden på vevstaken som sitter på vevpartiet. Du ska mäta ifrån centrum (mitten) av båda hålen i vevstaken.")
     End Sub
 
-    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         MsgBox("Här skriver du in måtten som du får när du mäter avgasporten i din cylinder.")
     End Sub
 
-    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         MsgBox("Här skriver du in måtten som du får när du mäter insugsporten i din cylinder.")
     End Sub
 
-    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         MsgBox("Här skriver du in måtten som du får när du mäter boostporten i din cylinder.")
     End Sub
 
-    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
         MsgBox("Här skriver du in måtten som du får när du mäter spolporten i din cylinder.")
     End Sub
 
-    Private Sub OmFunktionenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub OmFunktionenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OmFunktionenToolStripMenuItem.Click
         MsgBox("I denna funktion kan du räkna ut durationerna i din cylinder istället för att krångla med en gradskiva. Durationer är hur många grader portarna är öppna i vevaxelgrader.")
     End Sub
 
-    Private Sub HjälpToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub HjälpToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HjälpToolStripMenuItem.Click
         ' The help text tells users to enter 0 in both boxes for a port they lack, and 0 for
         ' intake when it is not piston-ported, so the values in these fields can be zero.
         MsgBox("Du ska mäta såhär: A är måttet ifrån portens överkant till cylinderns överkant och B är måttet på portens underkant till cylinderns överkant. (Mät med ett skjutmått.) Sedan skriver du in siffrona i rätt ruta ovanför för att räkna ut durationerna. Har du ingen boostport eller insugsport kan du skriva 0 i båda rutorna. Har du slidmatad eller reeds/membran insug skriver du 0 i den rutan, då denna funktion bara kan mäta kolvmatad insug.")
@@ -272,7 +272,7 @@ Partial Public Class Form6
     ''' Prepares the duration folder and the two flag files, then restores what earlier sessions
     ''' stored: the default flag, the measurements when that flag is on, and the advanced-mode view.
     ''' </summary>
-    Private Sub Form6_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form6_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The duration folder is created only when spar.txt is not found. Every save handler in
         ' this form writes into that folder, and StreamWriter does not create missing folders, so
         ' the writes depend on this step having run.
@@ -296,8 +296,8 @@ Partial Public Class Form6
             ' Spara textfilen.
             objTSW.Close()
         End If
-        ' avancerat.txt is seeded the same way from lblava. In this form it is written nowhere
-        ' else, so its content stays as first seeded.
+        ' avancerat.txt is seeded the same way from lblava. AvanceratLägeToolStripMenuItem_Click
+        ' rewrites it on each click.
         If Dir("C:\rexxysmopedprogram\duration\avancerat.txt") <> "" Then
 
         Else
@@ -324,8 +324,8 @@ Partial Public Class Form6
         ' Any value other than exactly "Ja" or "Nej", with case and spaces counted, leaves the
         ' check box in its designer state.
         If lblspar.Text = "Ja" Then
-            ' If spar_CheckedChanged is attached to this box, setting Checked here writes the same
-            ' flag straight back to spar.txt.
+            ' Setting Checked here raises spar_CheckedChanged, which writes the same flag straight
+            ' back to spar.txt.
             spar.Checked = True
         ElseIf lblspar.Text = "Nej" Then
             spar.Checked = False
@@ -547,7 +547,7 @@ Partial Public Class Form6
     ''' Ticking the default box stores only the flag. The measurements reload at start only from
     ''' files written by a save.
     ''' </summary>
-    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
         MsgBox("Med deafult kan du välja deafultvärlden själv. Bara bocka för rutan. Det betyder att alla mått är kvar varenda gång du öppnar den här funktionen. Glöm ej att spara först innan du stänger ner programmet för att det ska fungera! Detta för att du ska slippa skriva in alla mått på nytt om du stänger ner programmet.")
     End Sub
 
@@ -556,7 +556,7 @@ Partial Public Class Form6
     ''' text is written without a trailing line break, which matches the single ReadLine used to
     ''' load it.
     ''' </summary>
-    Private Sub SparaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub SparaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SparaToolStripMenuItem.Click
         Dim objTSW As System.IO.StreamWriter
 
         ' Skapa textfilen.
@@ -746,7 +746,7 @@ Partial Public Class Form6
     ''' quits without saving the measurements. Load reads it back to decide whether to restore the
     ''' fields.
     ''' </summary>
-    Private Sub spar_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub spar_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles spar.CheckedChanged
         ' Checked is Boolean, so exactly one of the two blocks runs per change.
         If spar.Checked = True Then
             ' Skapa textfilen.
@@ -779,7 +779,7 @@ Partial Public Class Form6
     ''' <summary>
     ''' Reloads the 21 fields from their files on demand, whatever the spar flag says.
     ''' </summary>
-    Private Sub ÖppnaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ÖppnaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÖppnaToolStripMenuItem.Click
         ' One Try covers all the reads. The first missing or unreadable file stops the sequence.
         ' Fields read before it keep their new values, and the rest keep their current text.
         Try
@@ -969,35 +969,35 @@ Partial Public Class Form6
     ''' <summary>
     ''' Shows the same boost-port text as Button8.
     ''' </summary>
-    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
         MsgBox("Här skriver du in måtten som du får när du mäter boostporten i din cylinder.")
     End Sub
 
     ''' <summary>
     ''' Shows the same boost-port text as Button8.
     ''' </summary>
-    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
         MsgBox("Här skriver du in måtten som du får när du mäter boostporten i din cylinder.")
     End Sub
 
     ''' <summary>
     ''' Shows the same transfer-port text as Button9.
     ''' </summary>
-    Private Sub Button10_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
         MsgBox("Här skriver du in måtten som du får när du mäter spolporten i din cylinder.")
     End Sub
 
     ''' <summary>
     ''' Shows the same transfer-port text as Button9.
     ''' </summary>
-    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
         MsgBox("Här skriver du in måtten som du får när du mäter spolporten i din cylinder.")
     End Sub
 
     ''' <summary>
     ''' Shows the same transfer-port text as Button9.
     ''' </summary>
-    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
         MsgBox("Här skriver du in måtten som du får när du mäter spolporten i din cylinder.")
     End Sub
 End Class

@@ -18,7 +18,7 @@ Partial Public Class Form6
     ''' under C:\rexxysmopedprogram\duration, and then the form closes. On No, it closes without
     ''' writing anything.
     ''' </summary>
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Dim msg As Object
         Dim style As Object
         Dim title As Object
@@ -136,7 +136,7 @@ Partial Public Class Form6
     ''' Flips the advanced-mode checkmark, stores "Ja" or "Nej" in avancerat.txt (overwriting it),
     ''' and toggles the five extra groups.
     ''' </summary>
-    Private Sub AvanceratLägeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AvanceratLägeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvanceratLägeToolStripMenuItem.Click
         ' The checkmark is flipped here by hand, so the Checked value tested below is already the
         ' new state.
         If AvanceratLägeToolStripMenuItem.Checked = True Then

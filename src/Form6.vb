@@ -46,7 +46,7 @@ Partial Public Class Form6
     Friend WithEvents lblblowspol3 As System.Windows.Forms.Label
     Friend WithEvents lblblowspol4 As System.Windows.Forms.Label
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ' Only the first empty field, in this order, is reported.
         If txtAbgasB.Text = "" Then
@@ -378,7 +378,7 @@ Partial Public Class Form6
     ''' Resets only the base inputs and the three main duration labels. Boost, extra transfer and
     ''' blowdown labels keep their values.
     ''' </summary>
-    Private Sub RensaFältenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RensaFältenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RensaFältenToolStripMenuItem.Click
 
         txtAbgasB.Text = ""
         txtavgasA.Text = ""
