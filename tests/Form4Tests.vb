@@ -8,10 +8,6 @@ Public Class Form4Tests
         Return {f.txtRpm, f.txtKubik, f.txtDur, f.txtFaktor, f.txtAvgas, f.txtStinger}
     End Function
 
-    Private Shared Function Texts(ByVal boxes As TextBox()) As String()
-        Return boxes.Select(Function(b) b.Text).ToArray()
-    End Function
-
     <Test>
     Public Sub KalkyleraWithDefaultsGivesTheWorkedExample()
         Dim f = Open(Of Form4)()

@@ -10,10 +10,6 @@ Public Class Form6Tests
                 f.TextBox3, f.TextBox5, f.txtAboost2, f.txtAboost3, f.txtBboost2, f.txtBboost3}
     End Function
 
-    Private Shared Function Texts(ByVal boxes As TextBox()) As String()
-        Return boxes.Select(Function(b) b.Text).ToArray()
-    End Function
-
     Private Shared Function Groups(ByVal f As Form6) As Boolean()
         Return {f.grp1.Visible, f.grp2.Visible, f.grp3.Visible, f.grp4.Visible, f.grp5.Visible}
     End Function

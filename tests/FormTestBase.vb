@@ -27,4 +27,8 @@ Public MustInherit Class FormTestBase
         f.Show()
         Return f
     End Function
+
+    Protected Shared Function Texts(ByVal boxes As TextBox()) As String()
+        Return boxes.Select(Function(b) b.Text).ToArray()
+    End Function
 End Class
