@@ -18,7 +18,9 @@ Public MustInherit Class FormTestBase
             f.Dispose()
         Next
         opened.Clear()
+        Dim folder = Environment.CurrentDirectory
         Environment.CurrentDirectory = oldFolder
+        Directory.Delete(folder, True)
     End Sub
 
     Protected Function Open(Of T As Form)(ByVal ParamArray args() As String) As T
