@@ -185,6 +185,7 @@ Public Class Form4
             potatis = mos * faktor 'Potatis
             utdrag = potatis - mos 'Utdrag från massa
         Catch ex As Exception
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
         End Try
 
@@ -203,6 +204,7 @@ Public Class Form4
             langd7 = utdrag - langd6
             langd8 = stinger * mos
         Catch ex As Exception
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
         End Try
 
@@ -237,6 +239,7 @@ Public Class Form4
 
 
         Catch ex As Exception
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
         End Try
 
@@ -418,7 +421,7 @@ Public Class Form4
     Private Sub Form4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Dir("C:\rexxysmopedprogram\pipedesign\spar.txt") <> vbNullString Then
         Else
-            MkDir("C:\rexxysmopedprogram\pipedesign")
+            My.Computer.FileSystem.CreateDirectory("C:\rexxysmopedprogram\pipedesign")
         End If
         If Dir("C:\rexxysmopedprogram\pipedesign\spar.txt") <> vbNullString Then
 

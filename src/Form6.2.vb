@@ -273,13 +273,13 @@ Partial Public Class Form6
     ''' stored: the default flag, the measurements when that flag is on, and the advanced-mode view.
     ''' </summary>
     Private Sub Form6_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' The duration folder is created only when spar.txt is not found. Every save handler in
-        ' this form writes into that folder, and StreamWriter does not create missing folders, so
-        ' the writes depend on this step having run.
+        ' The duration folder is created only when spar.txt is not found, and is kept when it is
+        ' already there. Every save handler in this form writes into that folder, and StreamWriter
+        ' does not create missing folders, so the writes depend on this step having run.
         If Dir("C:\rexxysmopedprogram\duration\spar.txt") <> "" Then
 
         Else
-            MkDir("C:\rexxysmopedprogram\duration")
+            My.Computer.FileSystem.CreateDirectory("C:\rexxysmopedprogram\duration")
         End If
         ' When spar.txt is missing, it is seeded with the design-time text of lblspar, so the
         ' first run follows whatever the designer put in that label.
@@ -330,191 +330,194 @@ Partial Public Class Form6
         ElseIf lblspar.Text = "Nej" Then
             spar.Checked = False
         End If
-        ' Saved fields are restored only when the flag reads "Ja". This block has no Try, so a
-        ' missing field file raises from OpenTextFileReader during Load, and the fields after it
-        ' keep their designer text. The open menu handler below catches the same failure instead.
+        ' Saved fields are restored only when the flag reads "Ja". As in Form4, a missing field
+        ' file, such as when the box was ticked before any save, ends the restore silently: the
+        ' fields from it on keep their designer text, and Load goes on.
         If lblspar.Text = "Ja" Then
-            Dim objFileReader5 As TextReader
-            Dim strLine5 As String
+            Try
+                Dim objFileReader5 As TextReader
+                Dim strLine5 As String
 
-            ' Each field file holds one value on one line. ReadLine keeps only the first line, so
-            ' text with line breaks comes back shortened. An empty file yields Nothing, which the
-            ' text box shows as empty.
-            objFileReader5 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtTDC.txt")
-            strLine5 = objFileReader5.ReadLine()
-            txtTDC.Text = strLine5
-            objFileReader5.Close()
-            ' Öppna textfilen.
-            Dim objFileReader7 As TextReader
-            Dim strLine7 As String
+                ' Each field file holds one value on one line. ReadLine keeps only the first line, so
+                ' text with line breaks comes back shortened. An empty file yields Nothing, which the
+                ' text box shows as empty.
+                objFileReader5 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtTDC.txt")
+                strLine5 = objFileReader5.ReadLine()
+                txtTDC.Text = strLine5
+                objFileReader5.Close()
+                ' Öppna textfilen.
+                Dim objFileReader7 As TextReader
+                Dim strLine7 As String
 
-            objFileReader7 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtKolv.txt")
-            strLine7 = objFileReader7.ReadLine()
-            txtKolv.Text = strLine7
-            objFileReader7.Close()
-            ' Öppna textfilen.
-            Dim objFileReader8 As TextReader
-            Dim strLine8 As String
+                objFileReader7 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtKolv.txt")
+                strLine7 = objFileReader7.ReadLine()
+                txtKolv.Text = strLine7
+                objFileReader7.Close()
+                ' Öppna textfilen.
+                Dim objFileReader8 As TextReader
+                Dim strLine8 As String
 
-            objFileReader8 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtSlaglangd.txt")
-            strLine8 = objFileReader8.ReadLine()
-            txtSlaglangd.Text = strLine8
-            objFileReader8.Close()
-            ' Öppna textfilen.
-            Dim objFileReader9 As TextReader
-            Dim strLine9 As String
+                objFileReader8 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtSlaglangd.txt")
+                strLine8 = objFileReader8.ReadLine()
+                txtSlaglangd.Text = strLine8
+                objFileReader8.Close()
+                ' Öppna textfilen.
+                Dim objFileReader9 As TextReader
+                Dim strLine9 As String
 
-            objFileReader9 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtVevstake.txt")
-            strLine9 = objFileReader9.ReadLine()
-            txtVevstake.Text = strLine9
-            objFileReader9.Close()
-            ' Öppna textfilen.
-            Dim objFileReader15 As TextReader
-            Dim strLine15 As String
+                objFileReader9 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtVevstake.txt")
+                strLine9 = objFileReader9.ReadLine()
+                txtVevstake.Text = strLine9
+                objFileReader9.Close()
+                ' Öppna textfilen.
+                Dim objFileReader15 As TextReader
+                Dim strLine15 As String
 
-            objFileReader15 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtavgasA.txt")
-            strLine15 = objFileReader15.ReadLine()
-            txtavgasA.Text = strLine15
-            objFileReader15.Close()
-            ' Öppna textfilen.
-            Dim objFileReader24 As TextReader
-            Dim strLine24 As String
+                objFileReader15 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtavgasA.txt")
+                strLine15 = objFileReader15.ReadLine()
+                txtavgasA.Text = strLine15
+                objFileReader15.Close()
+                ' Öppna textfilen.
+                Dim objFileReader24 As TextReader
+                Dim strLine24 As String
 
-            objFileReader24 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAbgasB.txt")
-            strLine24 = objFileReader24.ReadLine()
-            txtAbgasB.Text = strLine24
-            objFileReader24.Close()
-            ' Öppna textfilen.
-            Dim objFileReader1 As TextReader
-            Dim strLine1 As String
+                objFileReader24 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAbgasB.txt")
+                strLine24 = objFileReader24.ReadLine()
+                txtAbgasB.Text = strLine24
+                objFileReader24.Close()
+                ' Öppna textfilen.
+                Dim objFileReader1 As TextReader
+                Dim strLine1 As String
 
-            objFileReader1 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtInsugA.txt")
-            strLine1 = objFileReader1.ReadLine()
-            txtInsugA.Text = strLine1
-            objFileReader1.Close()
-            ' Öppna textfilen.
-            Dim objFileReader2 As TextReader
-            Dim strLine2 As String
+                objFileReader1 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtInsugA.txt")
+                strLine1 = objFileReader1.ReadLine()
+                txtInsugA.Text = strLine1
+                objFileReader1.Close()
+                ' Öppna textfilen.
+                Dim objFileReader2 As TextReader
+                Dim strLine2 As String
 
-            objFileReader2 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtInsugB.txt")
-            strLine2 = objFileReader2.ReadLine()
-            txtInsugB.Text = strLine2
-            objFileReader2.Close()
-            ' Öppna textfilen.
-            Dim objFileReader10 As TextReader
-            Dim strLine10 As String
+                objFileReader2 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtInsugB.txt")
+                strLine2 = objFileReader2.ReadLine()
+                txtInsugB.Text = strLine2
+                objFileReader2.Close()
+                ' Öppna textfilen.
+                Dim objFileReader10 As TextReader
+                Dim strLine10 As String
 
-            objFileReader10 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAboost.txt")
-            strLine10 = objFileReader10.ReadLine()
-            txtAboost.Text = strLine10
-            objFileReader10.Close()
-            ' Öppna textfilen.
-            Dim objFileReader25 As TextReader
-            Dim strLine25 As String
+                objFileReader10 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAboost.txt")
+                strLine10 = objFileReader10.ReadLine()
+                txtAboost.Text = strLine10
+                objFileReader10.Close()
+                ' Öppna textfilen.
+                Dim objFileReader25 As TextReader
+                Dim strLine25 As String
 
-            objFileReader25 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtBboost.txt")
-            strLine25 = objFileReader25.ReadLine()
-            txtBboost.Text = strLine25
-            objFileReader25.Close()
-            ' Öppna textfilen.
-            Dim objFileReader11 As TextReader
-            Dim strLine11 As String
+                objFileReader25 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtBboost.txt")
+                strLine25 = objFileReader25.ReadLine()
+                txtBboost.Text = strLine25
+                objFileReader25.Close()
+                ' Öppna textfilen.
+                Dim objFileReader11 As TextReader
+                Dim strLine11 As String
 
-            objFileReader11 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtSpolA.txt")
-            strLine11 = objFileReader11.ReadLine()
-            txtSpolA.Text = strLine11
-            objFileReader11.Close()
-            ' Öppna textfilen.
-            Dim objFileReader12 As TextReader
-            Dim strLine12 As String
+                objFileReader11 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtSpolA.txt")
+                strLine11 = objFileReader11.ReadLine()
+                txtSpolA.Text = strLine11
+                objFileReader11.Close()
+                ' Öppna textfilen.
+                Dim objFileReader12 As TextReader
+                Dim strLine12 As String
 
-            objFileReader12 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtSpolB.txt")
-            strLine12 = objFileReader12.ReadLine()
-            txtSpolB.Text = strLine12
-            objFileReader12.Close()
-            ' Öppna textfilen.
-            Dim objFileReader4 As TextReader
-            Dim strLine4 As String
+                objFileReader12 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtSpolB.txt")
+                strLine12 = objFileReader12.ReadLine()
+                txtSpolB.Text = strLine12
+                objFileReader12.Close()
+                ' Öppna textfilen.
+                Dim objFileReader4 As TextReader
+                Dim strLine4 As String
 
-            ' The reads from txtspol2 through TextBox5 alternate between the two name groups.
-            ' Order does not matter because each field has its own file, but the set of files must
-            ' match the save lists exactly.
-            objFileReader4 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtspol2.txt")
-            strLine4 = objFileReader4.ReadLine()
-            txtspol2.Text = strLine4
-            objFileReader4.Close()
-            ' Öppna textfilen.
-            Dim objFileReader26 As TextReader
-            Dim strLine26 As String
+                ' The reads from txtspol2 through TextBox5 alternate between the two name groups.
+                ' Order does not matter because each field has its own file, but the set of files must
+                ' match the save lists exactly.
+                objFileReader4 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtspol2.txt")
+                strLine4 = objFileReader4.ReadLine()
+                txtspol2.Text = strLine4
+                objFileReader4.Close()
+                ' Öppna textfilen.
+                Dim objFileReader26 As TextReader
+                Dim strLine26 As String
 
-            objFileReader26 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\TextBox1.txt")
-            strLine26 = objFileReader26.ReadLine()
-            TextBox1.Text = strLine26
-            objFileReader26.Close()
-            ' Öppna textfilen.
-            Dim objFileReader16 As TextReader
-            Dim strLine16 As String
+                objFileReader26 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\TextBox1.txt")
+                strLine26 = objFileReader26.ReadLine()
+                TextBox1.Text = strLine26
+                objFileReader26.Close()
+                ' Öppna textfilen.
+                Dim objFileReader16 As TextReader
+                Dim strLine16 As String
 
-            objFileReader16 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtspol3.txt")
-            strLine16 = objFileReader16.ReadLine()
-            txtspol3.Text = strLine16
-            objFileReader16.Close()
-            ' Öppna textfilen.
-            Dim objFileReader28 As TextReader
-            Dim strLine28 As String
+                objFileReader16 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtspol3.txt")
+                strLine16 = objFileReader16.ReadLine()
+                txtspol3.Text = strLine16
+                objFileReader16.Close()
+                ' Öppna textfilen.
+                Dim objFileReader28 As TextReader
+                Dim strLine28 As String
 
-            objFileReader28 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\TextBox3.txt")
-            strLine28 = objFileReader28.ReadLine()
-            TextBox3.Text = strLine28
-            objFileReader28.Close()
-            ' Öppna textfilen.
-            Dim objFileReader17 As TextReader
-            Dim strLine17 As String
+                objFileReader28 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\TextBox3.txt")
+                strLine28 = objFileReader28.ReadLine()
+                TextBox3.Text = strLine28
+                objFileReader28.Close()
+                ' Öppna textfilen.
+                Dim objFileReader17 As TextReader
+                Dim strLine17 As String
 
-            objFileReader17 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtspol4.txt")
-            strLine17 = objFileReader17.ReadLine()
-            txtspol4.Text = strLine17
-            objFileReader17.Close()
-            ' Öppna textfilen.
-            Dim objFileReader30 As TextReader
-            Dim strLine30 As String
+                objFileReader17 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtspol4.txt")
+                strLine17 = objFileReader17.ReadLine()
+                txtspol4.Text = strLine17
+                objFileReader17.Close()
+                ' Öppna textfilen.
+                Dim objFileReader30 As TextReader
+                Dim strLine30 As String
 
-            objFileReader30 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\TextBox5.txt")
-            strLine30 = objFileReader30.ReadLine()
-            TextBox5.Text = strLine30
-            objFileReader30.Close()
-            ' Öppna textfilen.
-            Dim objFileReader18 As TextReader
-            Dim strLine18 As String
+                objFileReader30 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\TextBox5.txt")
+                strLine30 = objFileReader30.ReadLine()
+                TextBox5.Text = strLine30
+                objFileReader30.Close()
+                ' Öppna textfilen.
+                Dim objFileReader18 As TextReader
+                Dim strLine18 As String
 
-            objFileReader18 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAboost2.txt")
-            strLine18 = objFileReader18.ReadLine()
-            txtAboost2.Text = strLine18
-            objFileReader18.Close()
-            ' Öppna textfilen.
-            Dim objFileReader23 As TextReader
-            Dim strLine23 As String
+                objFileReader18 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAboost2.txt")
+                strLine18 = objFileReader18.ReadLine()
+                txtAboost2.Text = strLine18
+                objFileReader18.Close()
+                ' Öppna textfilen.
+                Dim objFileReader23 As TextReader
+                Dim strLine23 As String
 
-            objFileReader23 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtBboost2.txt")
-            strLine23 = objFileReader23.ReadLine()
-            txtBboost2.Text = strLine23
-            objFileReader23.Close()
-            ' Öppna textfilen.
-            Dim objFileReader19 As TextReader
-            Dim strLine19 As String
+                objFileReader23 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtBboost2.txt")
+                strLine23 = objFileReader23.ReadLine()
+                txtBboost2.Text = strLine23
+                objFileReader23.Close()
+                ' Öppna textfilen.
+                Dim objFileReader19 As TextReader
+                Dim strLine19 As String
 
-            objFileReader19 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAboost3.txt")
-            strLine19 = objFileReader19.ReadLine()
-            txtAboost3.Text = strLine19
-            objFileReader19.Close()
-            ' Öppna textfilen.
-            Dim objFileReader22 As TextReader
-            Dim strLine22 As String
+                objFileReader19 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtAboost3.txt")
+                strLine19 = objFileReader19.ReadLine()
+                txtAboost3.Text = strLine19
+                objFileReader19.Close()
+                ' Öppna textfilen.
+                Dim objFileReader22 As TextReader
+                Dim strLine22 As String
 
-            objFileReader22 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtBboost3.txt")
-            strLine22 = objFileReader22.ReadLine()
-            txtBboost3.Text = strLine22
-            objFileReader22.Close()
+                objFileReader22 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\duration\txtBboost3.txt")
+                strLine22 = objFileReader22.ReadLine()
+                txtBboost3.Text = strLine22
+                objFileReader22.Close()
+            Catch ex As Exception
+            End Try
         End If
         Dim objFileReader13 As TextReader
         Dim strLine13 As String

@@ -48,27 +48,37 @@ Partial Public Class Form6
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        ' Only the first empty field, in this order, is reported.
+        ' Only the first empty field, in this order, is reported, and nothing is calculated.
         If txtAbgasB.Text = "" Then
             MsgBox("Skriv in värde B för avgas")
+            Exit Sub
         ElseIf txtavgasA.Text = "" Then
             MsgBox("Skriv in värde A för avgas")
+            Exit Sub
         ElseIf txtInsugA.Text = "" Then
             MsgBox("Skriv in värde A för insug")
+            Exit Sub
         ElseIf txtInsugB.Text = "" Then
             MsgBox("Skriv in värde B för avgas")
+            Exit Sub
         ElseIf txtKolv.Text = "" Then
             MsgBox("Skriv in längdne på kolven")
+            Exit Sub
         ElseIf txtSlaglangd.Text = "" Then
             MsgBox("Skriv in slaglängden")
+            Exit Sub
         ElseIf txtSpolA.Text = "" Then
             MsgBox("Skriv in värde A för spolport")
+            Exit Sub
         ElseIf txtSpolB.Text = "" Then
             MsgBox("Skriv in värde A för spolporten")
+            Exit Sub
         ElseIf txtTDC.Text = "" Then
             MsgBox("Skriv in värde för TDC (top deck clerense)")
+            Exit Sub
         ElseIf txtVevstake.Text = "" Then
             MsgBox("Skriv in längden på vevstaken")
+            Exit Sub
 
         End If
 
@@ -119,7 +129,8 @@ Partial Public Class Form6
         Catch ex As Exception
 
             ' A non-numeric field raises a conversion error here and ends the whole update. Labels
-            ' further down keep whatever they showed before.
+            ' further down keep whatever they showed before; the message says the run stopped.
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
 
         End Try
@@ -141,6 +152,7 @@ Partial Public Class Form6
 
         Catch ex As Exception
 
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
 
         End Try
@@ -159,6 +171,7 @@ Partial Public Class Form6
             lblSpolduration.Text = Sc_duration
 
         Catch ex As Exception
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
         End Try
 
@@ -182,6 +195,7 @@ Partial Public Class Form6
             txtDurrisBoost.Text = Sc_duration
 
         Catch ex As Exception
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
         End Try
 
@@ -257,6 +271,7 @@ Partial Public Class Form6
             lblspol4.Text = Sc_duration
 
         Catch ex As Exception
+            MsgBox("Skriv in ett tal i varje ruta.")
             Exit Sub
 
         End Try

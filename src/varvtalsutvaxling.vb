@@ -3,7 +3,8 @@ Public Class varvtalsutvaxling
     ''' <summary>
     ''' Every value stays a String, and VB turns it into a Double at each operator using the current
     ''' culture. So decimal commas such as "2,46" parse only where the comma is the decimal
-    ''' separator, and an empty or non-numeric box throws InvalidCastException.
+    ''' separator. An empty or non-numeric box would throw InvalidCastException, so it stops the
+    ''' calculation with a message first.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Deklarerar dina inmatade värden.
@@ -18,6 +19,10 @@ Public Class varvtalsutvaxling
         Dim f2 = txtFramdrev.Text
         Dim f3 = txtBakdrev.Text
         Dim hjul = txtBakhjul.Text
+        If Not {g1, g2, g3, g4, g5, g6, rpmin, f1, f2, f3, hjul}.All(AddressOf IsNumeric) Then
+            MsgBox("Skriv in ett tal i varje ruta.")
+            Exit Sub
+        End If
 
         'Deklarerar ett väde som räknas ut sen.
         Dim prhl As String
@@ -116,9 +121,11 @@ Public Class varvtalsutvaxling
     End Sub
 
     ''' <summary>
-    ''' Sets gears 2 and up only, so txt1 keeps whatever ratio it already held.
+    ''' Sets gears 2 and up only. The first-gear ratio is not known here, so txt1 is emptied for the
+    ''' user to fill in, rather than keeping another model's ratio.
     ''' </summary>
     Private Sub VäxladToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VäxladToolStripMenuItem3.Click
+        txt1.Text = ""
         txt2.Text = "1,77"
         txt3.Text = "1,26"
         txt4.Text = "0"
@@ -136,9 +143,10 @@ Public Class varvtalsutvaxling
     End Sub
 
     ''' <summary>
-    ''' Like the Puch preset, this leaves txt1 unchanged.
+    ''' Like the Puch preset, this empties txt1.
     ''' </summary>
     Private Sub VäxladToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VäxladToolStripMenuItem5.Click
+        txt1.Text = ""
         txt2.Text = "2,09"
         txt3.Text = "1,36"
         txt4.Text = "1,08"

@@ -22,7 +22,7 @@ Public Class Form4Tests
         Dim f = Open(Of Form4)()
         f.cmdRakna.PerformClick()
         f.txtRpm.Text = "abc"
-        f.cmdRakna.PerformClick()
+        Messages(AddressOf f.cmdRakna.PerformClick)
         Assert.AreEqual("1558", f.lbllangd.Text)
         Assert.AreEqual(23.06, CDbl(f.lbl1.Text), 0.01)
     End Sub
@@ -57,6 +57,11 @@ Public Class Form4Tests
         again.spar.Checked = False
         Assert.AreEqual("Nej", File.ReadAllText(Flag))
         Assert.AreEqual(defaults, Texts(Fields(Open(Of Form4)())))
+
+        ' A missing flag file is written again, in the folder that is already there.
+        File.Delete(Flag)
+        Open(Of Form4)()
+        Assert.AreEqual("Nej", File.ReadAllText(Flag))
     End Sub
 
     <Test>

@@ -30,6 +30,26 @@ Public MustInherit Class FormTestBase
         Return f
     End Function
 
+    ''' <summary>
+    ''' Runs the action, closing each message box that it shows, and returns their texts in order.
+    ''' The text is read from Mono's message box form.
+    ''' </summary>
+    Protected Shared Function Messages(ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim box = GetType(Form).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm")
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(o) o.GetType() Is box).ToArray()
+                                           shown.Add(CStr(box.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                           f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
     Protected Shared Function Texts(ByVal boxes As TextBox()) As String()
         Return boxes.Select(Function(b) b.Text).ToArray()
     End Function

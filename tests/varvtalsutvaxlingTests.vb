@@ -24,5 +24,10 @@ Public Class varvtalsutvaxlingTests
         f.VäxladToolStripMenuItem1.PerformClick()
         f.Button1.PerformClick()
         Assert.AreEqual("", f.lbl4_a.Text)
+
+        ' Puch 3 växlad has no first-gear ratio, so the box is emptied, and Räkna asks for it.
+        f.VäxladToolStripMenuItem3.PerformClick()
+        Assert.AreEqual("", f.txt1.Text)
+        Assert.AreEqual({"Skriv in ett tal i varje ruta."}, Messages(AddressOf f.Button1.PerformClick))
     End Sub
 End Class
