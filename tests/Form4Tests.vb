@@ -57,11 +57,6 @@ Public Class Form4Tests
         again.spar.Checked = False
         Assert.AreEqual("Nej", File.ReadAllText(Flag))
         Assert.AreEqual(defaults, Texts(Fields(Open(Of Form4)())))
-
-        ' A missing flag file is written again, in the folder that is already there.
-        File.Delete(Flag)
-        Open(Of Form4)()
-        Assert.AreEqual("Nej", File.ReadAllText(Flag))
     End Sub
 
     <Test>

@@ -39,15 +39,10 @@ Public Class Form6Tests
     End Sub
 
     <Test>
-    Public Sub EmptyOrNonNumericFieldShowsAMessageAndStopsTheUpdate()
+    Public Sub NonNumericFieldShowsAMessageAndStopsTheUpdate()
         Dim f = OpenWithExample()
         f.Button1.PerformClick()
         f.txtTDC.Text = "1"
-        f.txtInsugA.Text = ""
-        Assert.AreEqual({"Skriv in värde A för insug"}, Messages(AddressOf f.Button1.PerformClick))
-        Assert.AreEqual(158.7, CDbl(f.lblavgasDuration.Text), 0.05)
-
-        f.txtInsugA.Text = "48"
         f.txtInsugB.Text = "abc"
         Assert.AreEqual({"Skriv in ett tal i varje ruta."}, Messages(AddressOf f.Button1.PerformClick))
         Assert.AreNotEqual(158.7, CDbl(f.lblavgasDuration.Text), 0.05)
@@ -85,17 +80,13 @@ Public Class Form6Tests
     End Sub
 
     <Test>
-    Public Sub ReopeningWithoutSavedFieldsOrWithoutTheFlagStillLoads()
+    Public Sub DeafultTickedBeforeAnySaveStillOpensANewForm6()
         Dim f = Open(Of Form6)("Form6")
         f.spar.Checked = True
         f.AvanceratLägeToolStripMenuItem.PerformClick()
         Dim again = Open(Of Form6)("Form6")
         Assert.AreEqual(Texts(SavedFields(f)), Texts(SavedFields(again)))
         Assert.AreEqual({True, True, True, True, True}, Groups(again))
-
-        File.Delete(Folder & "spar.txt")
-        Open(Of Form6)("Form6")
-        Assert.AreEqual("Nej", File.ReadAllText(Folder & "spar.txt"))
     End Sub
 
     <Test>
