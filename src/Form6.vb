@@ -1,5 +1,4 @@
 Partial Public Class Form6
-    Inherits System.Windows.Forms.Form
 
     Dim spolA As String
     Dim insugB As String

@@ -1,6 +1,5 @@
 Imports System.IO
 Partial Public Class Form6
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents grp2 As System.Windows.Forms.GroupBox
     Friend WithEvents grp1 As System.Windows.Forms.GroupBox

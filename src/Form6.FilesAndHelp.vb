@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class Form6
-    Inherits Form
 
     ''' <summary>
     ''' Asks whether to save, then closes the form either way. The vbYesNo style allows only Yes or
