@@ -270,32 +270,32 @@ Public Class Form4
             Exit Sub
         End Try
         Dim summa As String
-        Dim tank As Integer
-        Dim sida As Integer
-        Dim tak As Integer
-        Dim juha As Integer
-        Dim ben As Integer
-        Dim inga As Integer
-        Dim bak As Integer
-        Dim steve As Integer
+        Dim avrundad1 As Integer
+        Dim avrundad2 As Integer
+        Dim avrundad3 As Integer
+        Dim avrundad4 As Integer
+        Dim avrundad5 As Integer
+        Dim avrundad6 As Integer
+        Dim avrundad7 As Integer
+        Dim avrundad8 As Integer
 
         ' CInt reads the label text back with the current culture and rounds to the nearest whole
         ' number, ties to even. The totals are therefore sums of rounded sections: the defaults
         ' give 1558. This block is outside any Try.
-        tank = CInt(lblLangd1.Text)
-        sida = CInt(lblLangd2.Text)
-        tak = CInt(lblLangd3.Text)
-        juha = CInt(lblLangd4.Text)
-        ben = CInt(lblLangd5.Text)
-        inga = CInt(lblLangd6.Text)
-        bak = CInt(lblLangd7.Text)
-        steve = CInt(lblLangd8.Text)
-        summa = CStr(tank + sida + tak + juha + ben + inga + bak + steve)
+        avrundad1 = CInt(lblLangd1.Text)
+        avrundad2 = CInt(lblLangd2.Text)
+        avrundad3 = CInt(lblLangd3.Text)
+        avrundad4 = CInt(lblLangd4.Text)
+        avrundad5 = CInt(lblLangd5.Text)
+        avrundad6 = CInt(lblLangd6.Text)
+        avrundad7 = CInt(lblLangd7.Text)
+        avrundad8 = CInt(lblLangd8.Text)
+        summa = CStr(avrundad1 + avrundad2 + avrundad3 + avrundad4 + avrundad5 + avrundad6 + avrundad7 + avrundad8)
         lbllangd.Text = summa
 
         ' Same sum without langd8, giving the length with the stinger pushed inside (1283 with the
         ' defaults).
-        Dim sting As String = CStr(tank + sida + tak + juha + ben + inga + bak)
+        Dim sting As String = CStr(avrundad1 + avrundad2 + avrundad3 + avrundad4 + avrundad5 + avrundad6 + avrundad7)
         lblsting.Text = sting
 
         lblreal1.Text = langd1
@@ -313,41 +313,41 @@ Public Class Form4
     ''' about saving first.
     ''' </summary>
     Private Sub AvslutaToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvslutaToolStripMenuItem.Click
-        Dim tunga As Object
+        Dim msg As Object
         Dim sak As Object
-        Dim steg1 As Object
-        Dim rubrik As Object
-        Dim svar As Object
+        Dim style As Object
+        Dim title As Object
+        Dim answer As Object
 
-        tunga = "Vill du spara innan du fortsätter?"
+        msg = "Vill du spara innan du fortsätter?"
         sak = 1000
-        steg1 = 36
-        rubrik = "Dalrerix Mopedprogram"
-        ' 36 means Yes/No buttons plus the question icon. Both answers close the form. Yes first
-        ' overwrites the six files with the fields as typed, empty or not.
-        svar = MsgBox(tunga, steg1, rubrik)
-        If svar = MsgBoxResult.Yes Then
+        style = MsgBoxStyle.YesNo + MsgBoxStyle.Question
+        title = "Dalrerix Mopedprogram"
+        ' Both answers close the form. Yes first overwrites the six files with the fields as typed,
+        ' empty or not.
+        answer = MsgBox(msg, style, title)
+        If answer = MsgBoxResult.Yes Then
 
-            Dim hub As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
-            hub.Write(txtRpm.Text)
-            hub.Close()
+            Dim rpmWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
+            rpmWriter.Write(txtRpm.Text)
+            rpmWriter.Close()
 
-            Dim kara As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
-            kara.Write(txtKubik.Text)
-            kara.Close()
+            Dim kubikWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
+            kubikWriter.Write(txtKubik.Text)
+            kubikWriter.Close()
 
-            Dim ca As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
-            ca.Write(txtDur.Text)
-            ca.Close()
-            Dim reg As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
-            reg.Write(txtFaktor.Text)
-            reg.Close()
-            Dim pe As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
-            pe.Write(txtAvgas.Text)
-            pe.Close()
-            Dim mu As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
-            mu.Write(txtStinger.Text)
-            mu.Close()
+            Dim durWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
+            durWriter.Write(txtDur.Text)
+            durWriter.Close()
+            Dim faktorWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
+            faktorWriter.Write(txtFaktor.Text)
+            faktorWriter.Close()
+            Dim avgasWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
+            avgasWriter.Write(txtAvgas.Text)
+            avgasWriter.Close()
+            Dim stingerWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
+            stingerWriter.Write(txtStinger.Text)
+            stingerWriter.Close()
             Me.Close()
         Else
             Me.Close()
@@ -432,14 +432,14 @@ Public Class Form4
             sparFil.Write(lblspar.Text)
             sparFil.Close()
         End If
-        Dim spar2 As StreamReader
+        Dim sparReader As StreamReader
         ' This reader has to be closed before spar.Checked is set, because setting it to True
         ' raises spar_CheckedChanged, which rewrites this same file.
-        spar2 = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\spar.txt")
+        sparReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\spar.txt")
         Dim line As String
-        line = spar2.ReadLine()
+        line = sparReader.ReadLine()
         lblspar.Text = CType(line, String)
-        spar2.Close()
+        sparReader.Close()
         If lblspar.Text = "Ja" Then
             spar.Checked = True
         ElseIf lblspar.Text = "Nej" Then
@@ -502,27 +502,27 @@ Public Class Form4
     Private Sub SparaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SparaToolStripMenuItem.Click
         ' Each StreamWriter replaces its file with the field text and no line break, so one
         ' ReadLine on load gets the whole value back.
-        Dim hub As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
-        hub.Write(txtRpm.Text)
-        hub.Close()
+        Dim rpmWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
+        rpmWriter.Write(txtRpm.Text)
+        rpmWriter.Close()
 
-        Dim kara As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
-        kara.Write(txtKubik.Text)
-        kara.Close()
+        Dim kubikWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
+        kubikWriter.Write(txtKubik.Text)
+        kubikWriter.Close()
 
 
-        Dim ca As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
-        ca.Write(txtDur.Text)
-        ca.Close()
-        Dim reg As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
-        reg.Write(txtFaktor.Text)
-        reg.Close()
-        Dim pe As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
-        pe.Write(txtAvgas.Text)
-        pe.Close()
-        Dim mu As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
-        mu.Write(txtStinger.Text)
-        mu.Close()
+        Dim durWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
+        durWriter.Write(txtDur.Text)
+        durWriter.Close()
+        Dim faktorWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
+        faktorWriter.Write(txtFaktor.Text)
+        faktorWriter.Close()
+        Dim avgasWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
+        avgasWriter.Write(txtAvgas.Text)
+        avgasWriter.Close()
+        Dim stingerWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
+        stingerWriter.Write(txtStinger.Text)
+        stingerWriter.Close()
     End Sub
 
     Private Sub ÖppnaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖppnaToolStripMenuItem.Click
@@ -596,40 +596,40 @@ Public Class Form4
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
-        Dim tunga As Object
+        Dim msg As Object
         Dim sak As Object
-        Dim steg1 As Object
-        Dim rubrik As Object
-        Dim svar As Object
-        tunga = "Vill du spara innan du fortsätter?"
+        Dim style As Object
+        Dim title As Object
+        Dim answer As Object
+        msg = "Vill du spara innan du fortsätter?"
         sak = 1000
-        steg1 = 36
-        rubrik = "Dalrerix Mopedprogram"
+        style = MsgBoxStyle.YesNo + MsgBoxStyle.Question
+        title = "Dalrerix Mopedprogram"
         ' Same prompt and behaviour as the Avsluta menu item: Yes saves all six fields, and either
         ' answer closes the form.
-        svar = MsgBox(tunga, steg1, rubrik)
-        If svar = MsgBoxResult.Yes Then
+        answer = MsgBox(msg, style, title)
+        If answer = MsgBoxResult.Yes Then
 
-            Dim hub As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
-            hub.Write(txtRpm.Text)
-            hub.Close()
+            Dim rpmWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
+            rpmWriter.Write(txtRpm.Text)
+            rpmWriter.Close()
 
-            Dim kara As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
-            kara.Write(txtKubik.Text)
-            kara.Close()
+            Dim kubikWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
+            kubikWriter.Write(txtKubik.Text)
+            kubikWriter.Close()
 
-            Dim ca As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
-            ca.Write(txtDur.Text)
-            ca.Close()
-            Dim reg As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
-            reg.Write(txtFaktor.Text)
-            reg.Close()
-            Dim pe As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
-            pe.Write(txtAvgas.Text)
-            pe.Close()
-            Dim mu As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
-            mu.Write(txtStinger.Text)
-            mu.Close()
+            Dim durWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
+            durWriter.Write(txtDur.Text)
+            durWriter.Close()
+            Dim faktorWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
+            faktorWriter.Write(txtFaktor.Text)
+            faktorWriter.Close()
+            Dim avgasWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
+            avgasWriter.Write(txtAvgas.Text)
+            avgasWriter.Close()
+            Dim stingerWriter As New StreamWriter("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
+            stingerWriter.Write(txtStinger.Text)
+            stingerWriter.Close()
             Me.Close()
         Else
             Me.Close()
