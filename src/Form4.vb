@@ -438,7 +438,7 @@ Public Class Form4
         sparReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\spar.txt")
         Dim line As String
         line = sparReader.ReadLine()
-        lblspar.Text = CType(line, String)
+        lblspar.Text = line
         sparReader.Close()
         If lblspar.Text = "Ja" Then
             spar.Checked = True
@@ -455,42 +455,42 @@ Public Class Form4
                 rpmReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
                 Dim line1 As String
                 line1 = rpmReader.ReadLine()
-                txtRpm.Text = CType(line1, String)
+                txtRpm.Text = line1
                 rpmReader.Close()
 
                 Dim kubikReader As StreamReader
                 kubikReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
                 Dim line2 As String
                 line2 = kubikReader.ReadLine()
-                txtKubik.Text = CType(line2, String)
+                txtKubik.Text = line2
                 kubikReader.Close()
 
                 Dim durReader As StreamReader
                 durReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
                 Dim line3 As String
                 line3 = durReader.ReadLine()
-                txtDur.Text = CType(line3, String)
+                txtDur.Text = line3
                 durReader.Close()
 
                 Dim faktorReader As StreamReader
                 faktorReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
                 Dim line4 As String
                 line4 = faktorReader.ReadLine()
-                txtFaktor.Text = CType(line4, String)
+                txtFaktor.Text = line4
                 faktorReader.Close()
 
                 Dim avgasReader As StreamReader
                 avgasReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
                 Dim line5 As String
                 line5 = avgasReader.ReadLine()
-                txtAvgas.Text = CType(line5, String)
+                txtAvgas.Text = line5
                 avgasReader.Close()
 
                 Dim stingerReader As StreamReader
                 stingerReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
                 Dim line6 As String
                 line6 = stingerReader.ReadLine()
-                txtStinger.Text = CType(line6, String)
+                txtStinger.Text = line6
                 stingerReader.Close()
 
             Catch Ex As Exception
@@ -531,42 +531,42 @@ Public Class Form4
             rpmReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtRpm.txt")
             Dim line1 As String
             line1 = rpmReader.ReadLine()
-            txtRpm.Text = CType(line1, String)
+            txtRpm.Text = line1
             rpmReader.Close()
 
             Dim kubikReader As StreamReader
             kubikReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtKubik.txt")
             Dim line2 As String
             line2 = kubikReader.ReadLine()
-            txtKubik.Text = CType(line2, String)
+            txtKubik.Text = line2
             kubikReader.Close()
 
             Dim durReader As StreamReader
             durReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtDur.txt")
             Dim line3 As String
             line3 = durReader.ReadLine()
-            txtDur.Text = CType(line3, String)
+            txtDur.Text = line3
             durReader.Close()
 
             Dim faktorReader As StreamReader
             faktorReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtFaktor.txt")
             Dim line4 As String
             line4 = faktorReader.ReadLine()
-            txtFaktor.Text = CType(line4, String)
+            txtFaktor.Text = line4
             faktorReader.Close()
 
             Dim avgasReader As StreamReader
             avgasReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtAvgas.txt")
             Dim line5 As String
             line5 = avgasReader.ReadLine()
-            txtAvgas.Text = CType(line5, String)
+            txtAvgas.Text = line5
             avgasReader.Close()
 
             Dim stingerReader As StreamReader
             stingerReader = My.Computer.FileSystem.OpenTextFileReader("C:\rexxysmopedprogram\pipedesign\txtStinger.txt")
             Dim line6 As String
             line6 = stingerReader.ReadLine()
-            txtStinger.Text = CType(line6, String)
+            txtStinger.Text = line6
             stingerReader.Close()
 
         Catch ex As Exception

@@ -342,7 +342,7 @@ Partial Public Class Form6
 
         'sätt annan färg om värdet är under 30 eller över 35'
 
-        If CDbl(lblboost1.Text) < (35) And CDbl(lblboost1.Text) > (30) Then
+        If CDbl(lblboost1.Text) < 35 And CDbl(lblboost1.Text) > 30 Then
             ' The bounds are exclusive: exactly 30 or exactly 35 falls to the Else and turns red.
             lblboost1.BackColor = Color.Green
         Else
