@@ -29,7 +29,6 @@ Public Class Form4
         End If
 
         Dim avgas As String
-        Dim dia1 As String
         Dim dia2 As String
         Dim dia3 As String
         Dim dia4 As String
@@ -52,22 +51,18 @@ Public Class Form4
         Dim rpm As String
         Dim stinger As String
         Dim konstant As String
-        Dim maxLangd As String
         Dim kubikRpm As String
         Dim rotKubikRpm As String
         Dim headerDia As String
         Dim kubikRpmLag As String
         Dim rotKubikRpmLag As String
         Dim effDur As String
-        Dim tjugo As String
         Dim diaLag As String
 
         Dim tid As String
         Dim rpmLag As String
         Dim tidLag As String
         Dim totLangd As String
-        Dim langdFaktor As String
-        Dim langdDiff As String
         Dim utdrag As String
 
         Try
@@ -119,11 +114,6 @@ Public Class Form4
             Exit Sub
         End Try
         Try
-            dia1 = lbl1.Text
-        Catch ex As Exception
-            Exit Sub
-        End Try
-        Try
             dia2 = lbl2.Text
         Catch ex As Exception
             Exit Sub
@@ -167,7 +157,6 @@ Public Class Form4
             ' current culture. This constant and the default field texts use a decimal comma, so
             ' the results only come out right where a comma is the decimal separator.
             konstant = "41,66666"
-            tjugo = 20
             ' Worked example with the default fields (152°, 6000 rpm, factor 1,4): effDur 132, tid
             ' 0.022, rpmLag 5000, tidLag 0.0264, totLangd about 1100, mos about 916.67, potatis
             ' about 1283.33, utdrag about 366.67.
@@ -178,9 +167,6 @@ Public Class Form4
             rpmLag = rpm - 1000
             tidLag = effDur / rpmLag
             totLangd = konstant * tidLag * 1000 ' Total Längd
-            maxLangd = konstant * tid * 1000 ' Längd upp till max effekt.
-            langdFaktor = maxLangd * faktor
-            langdDiff = langdFaktor - tid
             mos = konstant * tid * 1000 'Massa
             potatis = mos * faktor 'Potatis
             utdrag = potatis - mos 'Utdrag från massa
@@ -314,13 +300,11 @@ Public Class Form4
     ''' </summary>
     Private Sub AvslutaToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AvslutaToolStripMenuItem.Click
         Dim msg As Object
-        Dim sak As Object
         Dim style As Object
         Dim title As Object
         Dim answer As Object
 
         msg = "Vill du spara innan du fortsätter?"
-        sak = 1000
         style = MsgBoxStyle.YesNo + MsgBoxStyle.Question
         title = "Dalrerix Mopedprogram"
         ' Both answers close the form. Yes first overwrites the six files with the fields as typed,
@@ -597,12 +581,10 @@ Public Class Form4
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim msg As Object
-        Dim sak As Object
         Dim style As Object
         Dim title As Object
         Dim answer As Object
         msg = "Vill du spara innan du fortsätter?"
-        sak = 1000
         style = MsgBoxStyle.YesNo + MsgBoxStyle.Question
         title = "Dalrerix Mopedprogram"
         ' Same prompt and behaviour as the Avsluta menu item: Yes saves all six fields, and either

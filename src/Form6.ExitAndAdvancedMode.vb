@@ -21,7 +21,6 @@ Partial Public Class Form6
         Dim msg As Object
         Dim style As Object
         Dim title As Object
-        Dim ctxt As Object
         Dim answer As Object
 
         msg = "Vill du spara innan du fortsätter?"
@@ -30,7 +29,6 @@ Partial Public Class Form6
         style = MsgBoxStyle.YesNo + _
           MsgBoxStyle.Question
         title = "Dalrerix Mopedprogram"
-        ctxt = 1000
         answer = MsgBox(msg, style, title)
 
         If answer = MsgBoxResult.Yes Then

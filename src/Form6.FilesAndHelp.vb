@@ -12,14 +12,12 @@ Partial Public Class Form6
         Dim msg As Object
         Dim style As Object
         Dim title As Object
-        Dim ctxt As Object
 
         msg = "Vill du spara innan du fortsätter?" ' Meddelande i MessageBox
         ' vbYesNo and vbQuestion are flag values, and their sum selects both the button set and
         ' the icon.
         style = vbYesNo + vbQuestion ' Typ av kmd knappar och symbol
         title = "Dalrerix Mopedprogram" ' Titel i MessageBox
-        ctxt = 1000 ' Anger sammanhang för Helpfilen
 
         ' Visa MessageBox.
         result = MsgBox(msg, style, title)

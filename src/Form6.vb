@@ -83,9 +83,9 @@ Partial Public Class Form6
 
         ' Every operand and intermediate is a String, so each arithmetic step converts text to
         ' Double using the current culture. Each assignment then stores the result back as text.
-        Dim tdc, avgasA, slaglangd, vevstakelangd, avstandcylentraxCenter, kolvlangd As String
+        Dim tdc, avgasA, slaglangd, vevstakelangd, kolvlangd As String
 
-        Dim Sa_vinkel, Sa_grader, Sa_rad, Ba, Ba_cos, A_spol, Ba_spol As String
+        Dim Sa_vinkel, Sa_grader, Ba, Ba_cos, A_spol, Ba_spol As String
 
         Dim Sb_rad, Sb_grader, Sb_duration, A_bspol As String
 
@@ -108,8 +108,6 @@ Partial Public Class Form6
             ' add numbers. Putting two String operands first, such as vevstakelangd + tdc, would
             ' concatenate them instead.
             Ba = slaglangd / 2 + vevstakelangd + tdc - avgasA
-            avstandcylentraxCenter = slaglangd / 2
-            Sa_rad = slaglangd * Ba
             ' Law of cosines for the crank angle between the cylinder axis and the crank pin.
             ' slaglangd * Ba equals 2 · (stroke/2) · Ba, the usual 2ab denominator.
             Ba_cos = (Ba ^ 2 + (slaglangd / 2) ^ 2 - (vevstakelangd) ^ 2) / (slaglangd * Ba)
@@ -176,10 +174,9 @@ Partial Public Class Form6
 
         'Beräknad av kanal centerbreddd vid övre dödpunkten'
 
-        Dim Ba_boost, Bb_boost As String
+        Dim Ba_boost As String
 
         Ba_boost = txtAboost.Text
-        Bb_boost = txtBboost.Text
 
         Try
 
@@ -199,7 +196,7 @@ Partial Public Class Form6
         End Try
 
         'Beräkning boost 2'
-        Dim boost2a, boost2b As String
+        Dim boost2a As String
 
         ' Boost 2, boost 3 and transfers 2–4 share one Try. A bad entry in any of them skips all
         ' the later ones and the blowdown step.
@@ -208,7 +205,6 @@ Partial Public Class Form6
 
             ' beräkning första boost 2
             boost2a = txtAboost2.Text
-            boost2b = txtBboost2.Text
 
             A_spol = slaglangd / 2 + vevstakelangd + tdc - boost2a
             Ba_spol = (A_spol ^ 2 + (slaglangd / 2) ^ 2 - (vevstakelangd) ^ 2) / (slaglangd * A_spol)
@@ -220,9 +216,8 @@ Partial Public Class Form6
             lblduration_boost2.Text = Sc_duration
 
             ' beräkning boost 3
-            Dim boost3a, boost3b As String
+            Dim boost3a As String
             boost3a = txtAboost3.Text
-            boost3b = txtBboost3.Text
 
             A_spol = slaglangd / 2 + vevstakelangd + tdc - boost3a
             Ba_spol = (A_spol ^ 2 + (slaglangd / 2) ^ 2 - (vevstakelangd) ^ 2) / (slaglangd * A_spol)
