@@ -22,7 +22,7 @@ Partial Public Class Form6
         ' Visa MessageBox.
         result = MsgBox(msg, style, title)
 
-        ' On Yes, each of the 21 fields is written to its own text file named after the control.
+        ' On Yes, each of the 22 fields is written to its own text file named after the control.
         ' This list is the same as in SparaToolStripMenuItem_Click and must stay in step with the
         ' reads in Form6_Load and ÖppnaToolStripMenuItem_Click.
         If result = MsgBoxResult.Yes Then
@@ -552,7 +552,7 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Saves the same 21 fields as the exit prompt, one file each, overwriting previous values. The
+    ''' Saves the same 22 fields as the exit prompt, one file each, overwriting previous values. The
     ''' text is written without a trailing line break, which matches the single ReadLine used to
     ''' load it.
     ''' </summary>
@@ -777,7 +777,7 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Reloads the 21 fields from their files on demand, whatever the spar flag says.
+    ''' Reloads the 22 fields from their files on demand, whatever the spar flag says.
     ''' </summary>
     Private Sub ÖppnaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ÖppnaToolStripMenuItem.Click
         ' One Try covers all the reads. The first missing or unreadable file stops the sequence.

@@ -2,8 +2,8 @@ Partial Public Class Form6
 
     Dim spolA As String
     Dim insugB As String
-    Dim tal9 As String
-    Dim tal10 As String
+    Dim Sa_duration As String
+    Dim Sb_cos As String
 
     Friend WithEvents txtTDC As System.Windows.Forms.TextBox
     Friend WithEvents txtKolv As System.Windows.Forms.TextBox
@@ -119,9 +119,9 @@ Partial Public Class Form6
             ' The port is open on both sides of bottom dead centre, so the duration is twice the
             ' angle short of 180. Example: stroke 40, rod 85, TDC 0, A 26 gives Ba 79, cosine
             ' -584/3160 ≈ -0.185, angle ≈ 100.65°, duration ≈ 158.7°.
-            tal9 = 2 * (180 - Sa_grader)
+            Sa_duration = 2 * (180 - Sa_grader)
 
-            lblavgasDuration.Text = tal9
+            lblavgasDuration.Text = Sa_duration
 
         Catch ex As Exception
 
@@ -137,9 +137,9 @@ Partial Public Class Form6
             ' Adding the piston length moves the reference from the crown to the skirt edge.
             A_bspol = slaglangd / 2 + vevstakelangd + tdc + kolvlangd - insugB
 
-            tal10 = (A_bspol ^ 2 + (slaglangd / 2) ^ 2 - (vevstakelangd) ^ 2) / (slaglangd * A_bspol)
+            Sb_cos = (A_bspol ^ 2 + (slaglangd / 2) ^ 2 - (vevstakelangd) ^ 2) / (slaglangd * A_bspol)
 
-            Sb_rad = Math.Atan(-tal10 / Math.Sqrt(-tal10 * tal10 + 1)) + 2 * Math.Atan(1)
+            Sb_rad = Math.Atan(-Sb_cos / Math.Sqrt(-Sb_cos * Sb_cos + 1)) + 2 * Math.Atan(1)
 
             Sb_grader = Sb_rad * 180 / 3.14159265
             ' Unlike the exhaust and transfer ports, the span here is twice the angle itself, not
