@@ -27,19 +27,19 @@ Public Class varvtalsutvaxling
         'Deklarerar ett väde som räknas ut sen.
         Dim prhl As String
         Dim utdrev As String
-        Dim rpmin2 As String
-        Dim rpmpr As String
-        Dim rpmut As String
-        Dim rpmut1 As String
-        Dim rpm1 As String
-        Dim rpm2 As String
+        Dim varvUt1 As String
+        Dim hjulvarv1 As String
+        Dim hastighet1 As String
+        Dim varvUt2 As String
+        Dim hjulvarv2 As String
+        Dim hastighet2 As String
 
         'Hastighetsberäkning av mopeden
         prhl = rpmin / f1'Räknar ut varvet på utsidan av primär-drevet
         utdrev = f3 / f2'Räknar ut varvet på utsidan av bakdrevet
-        rpmin2 = prhl / g1
-        rpmpr = rpmin2 / utdrev
-        rpmut = rpmpr * hjul * 60 / 100000'Mopedens hastighet i km/h @ första växeln.
+        varvUt1 = prhl / g1
+        hjulvarv1 = varvUt1 / utdrev
+        hastighet1 = hjulvarv1 * hjul * 60 / 100000'Mopedens hastighet i km/h @ första växeln.
 
         ' Only the exact text "0" marks an unused gear; "00" or "0,0" is still calculated and
         ' shows 0.
@@ -47,41 +47,41 @@ Public Class varvtalsutvaxling
 
         ' g2 may be "0" at this point; Double division then gives Infinity instead of throwing, so
         ' the quotient is taken before the check.
-        rpmut1 = prhl / g2
-        rpm1 = rpmut1 / utdrev
-        rpm2 = rpm1 * hjul * 60 / 100000'Mopedens hastighet i km/h @ andra växeln.
+        varvUt2 = prhl / g2
+        hjulvarv2 = varvUt2 / utdrev
+        hastighet2 = hjulvarv2 * hjul * 60 / 100000'Mopedens hastighet i km/h @ andra växeln.
 
         ' Primary ratio, sprockets and wheel cancel out here. The speed reached in first gear at
         ' max revs is turned back into revs in second, which leaves rpmin × g2 / g1. With the
         ' defaults that is 10000 × 1,47 / 2,46 ≈ 5976 rpm, shown unrounded.
-        If txt2.Text <> "0" Then lbl2_a.Text = (rpmut / 60) * 100000 / hjul * utdrev * g2 * f1
+        If txt2.Text <> "0" Then lbl2_a.Text = (hastighet1 / 60) * 100000 / hjul * utdrev * g2 * f1
         If txt3.Text = "0" Then lbl3_a.Text = ""
-        Dim rpmut2 As String = prhl / g3
-        Dim rpm11 As String = rpmut2 / utdrev
-        Dim rpm12 As String = rpm11 * hjul * 60 / 100000'Mopedens hastighet i km/h @ tredje växeln.
-        ' Uses rpm2, the second-gear speed at max revs, so this works out to rpmin × g3 / g2; the
-        ' defaults give 10000 × 0,96 / 1,47 ≈ 6531 rpm.
-        If txt3.Text <> "0" Then lbl3_a.Text = (rpm2 / 60) * 100000 / hjul * utdrev * g3 * f1
+        Dim varvUt3 As String = prhl / g3
+        Dim hjulvarv3 As String = varvUt3 / utdrev
+        Dim hastighet3 As String = hjulvarv3 * hjul * 60 / 100000'Mopedens hastighet i km/h @ tredje växeln.
+        ' Uses hastighet2, the second-gear speed at max revs, so this works out to rpmin × g3 / g2;
+        ' the defaults give 10000 × 0,96 / 1,47 ≈ 6531 rpm.
+        If txt3.Text <> "0" Then lbl3_a.Text = (hastighet2 / 60) * 100000 / hjul * utdrev * g3 * f1
 
         If txt4.Text = "0" Then lbl4_a.Text = ""
-        Dim rpmut3 As String = prhl / g4
-        Dim rpm21 As String = rpmut3 / utdrev
-        Dim rpm22 As String = rpm21 * hjul * 60 / 100000 'Mopedens hastighet i km/h @ fjärde växeln.
-        ' Each gear must pair with the speed of the gear before it (rpm12 here, then rpm22 and
-        ' rpm32), so the chain depends on this order.
-        If txt4.Text <> "0" Then lbl4_a.Text = (rpm12 / 60) * 100000 / hjul * utdrev * g4 * f1
+        Dim varvUt4 As String = prhl / g4
+        Dim hjulvarv4 As String = varvUt4 / utdrev
+        Dim hastighet4 As String = hjulvarv4 * hjul * 60 / 100000 'Mopedens hastighet i km/h @ fjärde växeln.
+        ' Each gear must pair with the speed of the gear before it (hastighet3 here, then
+        ' hastighet4 and hastighet5), so the chain depends on this order.
+        If txt4.Text <> "0" Then lbl4_a.Text = (hastighet3 / 60) * 100000 / hjul * utdrev * g4 * f1
 
         If txt5.Text = "0" Then lbl5_a.Text = ""
-        Dim rpmut4 As String = prhl / g5
-        Dim rpm31 As String = rpmut4 / utdrev
-        Dim rpm32 As String = rpm31 * hjul * 60 / 100000'Mopedens hastighet i km/h @ femte växeln.
-        If txt5.Text <> "0" Then lbl5_a.Text = (rpm22 / 60) * 100000 / hjul * utdrev * g5 * f1
+        Dim varvUt5 As String = prhl / g5
+        Dim hjulvarv5 As String = varvUt5 / utdrev
+        Dim hastighet5 As String = hjulvarv5 * hjul * 60 / 100000'Mopedens hastighet i km/h @ femte växeln.
+        If txt5.Text <> "0" Then lbl5_a.Text = (hastighet4 / 60) * 100000 / hjul * utdrev * g5 * f1
 
         If txt6.Text = "0" Then lbl6_a.Text = ""
-        Dim rpmut5 As String = prhl / g6
-        Dim rpm41 As String = rpmut5 / utdrev
-        Dim rpm42 As String = rpm41 * hjul * 60 / 100000'Mopedens hastighet i km/h @ sjätte växeln.
-        If txt6.Text <> "0" Then lbl6_a.Text = (rpm32 / 60) * 100000 / hjul * utdrev * g6 * f1
+        Dim varvUt6 As String = prhl / g6
+        Dim hjulvarv6 As String = varvUt6 / utdrev
+        Dim hastighet6 As String = hjulvarv6 * hjul * 60 / 100000'Mopedens hastighet i km/h @ sjätte växeln.
+        If txt6.Text <> "0" Then lbl6_a.Text = (hastighet5 / 60) * 100000 / hjul * utdrev * g6 * f1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
